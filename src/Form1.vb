@@ -76,7 +76,7 @@ Public Class Form1
     End Sub
     ''' <summary>
     ''' Swaps the first character of the three path boxes between "e" and "f" according to the
-    ''' audio/drive choice. Only the exact text "No" takes the "e" branch; any other text gives "f".
+    ''' Use F drive choice. Only the exact text "No" takes the "e" branch; any other text gives "f".
     ''' </summary>
     Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
         Dim tmp As String
@@ -193,7 +193,7 @@ Public Class Form1
             ' Paths and names are wrapped in Chr(34) double quotes. Plain Yes/No and numeric
             ' values are written unquoted.
             Print(1, "DVDPlayer" + Chr(9) + "= " + Chr(34) + TextBox4.Text + Chr(34) + NL)
-            Print(1, "AutoLaunchAudio" + Chr(9) + "= " + ComboBox4.Text + NL)
+            Print(1, "AutoLaunchAudio" + Chr(9) + "= " + ComboBox3.Text + NL)
             Print(1, "AudioPlayer" + Chr(9) + "= " + Chr(34) + TextBox1.Text + Chr(34) + NL)
             Print(1, "MSDashBoard" + Chr(9) + "= " + Chr(34) + TextBox1.Text + Chr(34) + NL)
             Print(1, "UseFDrive" + Chr(9) + "= " + ComboBox4.Text + NL)
