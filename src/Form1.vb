@@ -86,31 +86,31 @@ Public Class Form1
             tmp = TextBox2.Text
             ' The Mid$ statement overwrites characters in place and never changes the string's
             ' length. Example: "f:\games" becomes "e:\games".
-            Mid$(tmp, 1, 1) = "e" 'Add in an "e" so it will be disabled 
+            If tmp <> "" Then Mid$(tmp, 1, 1) = "e" 'Add in an "e" so it will be disabled 
             TextBox2.Text = tmp
 
             ' Changing TextBox3 raises its TextChanged handler, which rebuilds TextBox4 from it.
             ' The letter written into TextBox4 just after then matches the one already there.
             tmp = TextBox3.Text
-            Mid$(tmp, 1, 1) = "e" 'Add in an "e" so it will be disabled 
+            If tmp <> "" Then Mid$(tmp, 1, 1) = "e" 'Add in an "e" so it will be disabled 
             TextBox3.Text = tmp
 
             tmp = TextBox4.Text
-            Mid$(tmp, 1, 1) = "e" 'Add in an "e" so it will be disabled 
+            If tmp <> "" Then Mid$(tmp, 1, 1) = "e" 'Add in an "e" so it will be disabled 
             TextBox4.Text = tmp
             Exit Sub
         End If
 
         tmp = TextBox2.Text
-        Mid$(tmp, 1, 1) = "f"
+        If tmp <> "" Then Mid$(tmp, 1, 1) = "f"
         TextBox2.Text = tmp
 
         tmp = TextBox3.Text
-        Mid$(tmp, 1, 1) = "f"
+        If tmp <> "" Then Mid$(tmp, 1, 1) = "f"
         TextBox3.Text = tmp
 
         tmp = TextBox4.Text
-        Mid$(tmp, 1, 1) = "f"
+        If tmp <> "" Then Mid$(tmp, 1, 1) = "f"
         TextBox4.Text = tmp
     End Sub
 

@@ -30,7 +30,7 @@ Module Module1
         Dim nr As Integer = 1
 
         ' File number 1 must already be open.
-        Print(nr, txt)
+        PrintLine(nr, txt)
     End Function
 
 End Module

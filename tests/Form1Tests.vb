@@ -175,6 +175,13 @@ Public Class Form1Tests
             f.ComboBox4.SelectedIndex = 0
             Assert.Equal("f:\games", f.TextBox2.Text)
             Assert.Equal("f:\apps\dvdx\default.xbe", f.TextBox4.Text)
+
+            f.TextBox2.Text = ""
+            f.ComboBox4.SelectedIndex = 1
+            Assert.Equal("", f.TextBox2.Text)
+            Assert.Equal("e:\apps", f.TextBox3.Text)
+            f.ComboBox4.SelectedIndex = 0
+            Assert.Equal("", f.TextBox2.Text)
         End Using
     End Sub
 
@@ -208,8 +215,32 @@ Public Class Form1Tests
         Assert.True(lists.All(Function(l) l.Count = 0))
 
         ' Visual Basic keeps file numbers per assembly, and the program opens number 1 only inside
-        ' Button1_Click: with none open, Write_line's Print to number 1 is refused.
+        ' Button1_Click: with none open, Write_line's PrintLine to number 1 is refused.
         Dim ex = Assert.Throws(Of IOException)(Sub() Module1.Write_line("Section ""Root"""))
         Assert.Equal("Bad file name or number.", ex.Message)
+
+        ' Inside Button1_Click, where number 1 is evox.ini, reading this box's text calls Write_line:
+        ' its text takes a line of its own, before the Name line.
+        UseFreshFolder()
+        Using f As Form1 = OpenForm()
+            f.TextBox13 = New LineWritingBox()
+            WatchForMessage()
+            f.Button1.PerformClick()
+            MessageSeen()
+            Assert.Contains(vbCrLf & "one" & vbCrLf & "Name" & vbTab & vbTab & "= Den" & vbCrLf, File.ReadAllText("evox.ini"))
+        End Using
     End Sub
+
+    Private Class LineWritingBox
+        Inherits TextBox
+
+        Public Overrides Property Text() As String
+            Get
+                Module1.Write_line("one")
+                Return "Den"
+            End Get
+            Set(ByVal value As String)
+            End Set
+        End Property
+    End Class
 End Class
