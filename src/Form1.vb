@@ -609,7 +609,7 @@ Public Class Form1
         End Select
     End Sub
 
-    Private Sub ltrig_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ltrig.Click
+    Private Sub ltrig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ltrig.Click
         Dim t As Boolean = True
 
         ' The count is kept on Click, not CheckedChanged, because setting Checked from code does
@@ -631,7 +631,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub rtrig_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtrig.Click
+    Private Sub rtrig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtrig.Click
         Dim t As Boolean = True
 
         If buttons = 4 And rtrig.Checked = t Then
@@ -650,7 +650,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub back_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles back.Click
+    Private Sub back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles back.Click
         Dim t As Boolean = True
 
         If buttons = 4 And back.Checked = t Then
@@ -667,7 +667,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub start_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles start.Click
+    Private Sub start_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles start.Click
         Dim t As Boolean = True
 
         If buttons = 4 And start.Checked = t Then
@@ -685,7 +685,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub white_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles white.Click
+    Private Sub white_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles white.Click
         Dim t As Boolean = True
 
         If buttons = 4 And white.Checked = t Then
@@ -702,7 +702,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub black_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles black.Click
+    Private Sub black_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles black.Click
         Dim t As Boolean = True
 
         If buttons = 4 And black.Checked = t Then
@@ -719,7 +719,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Y_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Y.Click
+    Private Sub Y_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Y.Click
 
         Dim t As Boolean = True
 
@@ -737,7 +737,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub B_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B.Click
+    Private Sub B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B.Click
 
         Dim t As Boolean = True
 
@@ -755,7 +755,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub X_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X.Click
+    Private Sub X_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X.Click
 
         Dim t As Boolean = True
 
@@ -773,7 +773,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub A_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A.Click
+    Private Sub A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A.Click
 
         Dim t As Boolean = True
 
@@ -796,7 +796,7 @@ Public Class Form1
     ''' This CheckedChanged handler is left empty on purpose. It also fires when code sets Checked,
     ''' so counting here would double-count the undo in the Click handler.
     ''' </summary>
-    Private Sub ltrig_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ltrig.CheckedChanged
+    Private Sub ltrig_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ltrig.CheckedChanged
 
     End Sub
 End Class
