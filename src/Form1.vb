@@ -168,8 +168,6 @@ Public Class Form1
     ''' list, skin text and menu layout are fixed text.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim t As Boolean = True
-
         ' Four reset buttons must be chosen before anything is written. Setting the option back to
         ' "Yes" runs ComboBox11's handler, which keeps the button boxes enabled so the choice can
         ' be completed.
@@ -218,61 +216,61 @@ Public Class Form1
             Print(1, "[IGR]" + NL) 'Add in []
             ' From here each button line starts with NL instead of ending with one. The NL after
             ' "[IGR]" plus this leading NL leaves one blank line after the header.
-            If start.Checked = t Then
+            If start.Checked Then
                 Print(1, NL + "Start_Button" + Chr(9) + "= Yes")
             Else
                 Print(1, NL + "Start_Button" + Chr(9) + "= No")
             End If
 
-            If back.Checked = t Then
+            If back.Checked Then
                 Print(1, NL + "Back_Button" + Chr(9) + "= Yes")
             Else
                 Print(1, NL + "Back_Button" + Chr(9) + "= No")
             End If
 
-            If ltrig.Checked = t Then
+            If ltrig.Checked Then
                 Print(1, NL + "L_Trig" + Chr(9) + Chr(9) + "= Yes")
             Else
                 Print(1, NL + "L_Trig" + Chr(9) + Chr(9) + "= No")
             End If
 
-            If rtrig.Checked = t Then
+            If rtrig.Checked Then
                 Print(1, NL + "R_Trig" + Chr(9) + Chr(9) + "= Yes")
             Else
                 Print(1, NL + "R_Trig" + Chr(9) + Chr(9) + "= No")
             End If
 
-            If white.Checked = t Then
+            If white.Checked Then
                 Print(1, NL + "White_Button" + Chr(9) + "= Yes")
             Else
                 Print(1, NL + "White_Button" + Chr(9) + "= No")
             End If
 
-            If black.Checked = t Then
+            If black.Checked Then
                 Print(1, NL + "Black_Button" + Chr(9) + "= Yes")
             Else
                 Print(1, NL + "Black_Button" + Chr(9) + "= No")
             End If
 
-            If A.Checked = t Then
+            If A.Checked Then
                 Print(1, NL + "A_Button" + Chr(9) + "= Yes")
             Else
                 Print(1, NL + "A_Button" + Chr(9) + "= No")
             End If
 
-            If B.Checked = t Then
+            If B.Checked Then
                 Print(1, NL + "B_Button" + Chr(9) + "= Yes")
             Else
                 Print(1, NL + "B_Button" + Chr(9) + "= No")
             End If
 
-            If X.Checked = t Then
+            If X.Checked Then
                 Print(1, NL + "X_Button" + Chr(9) + "= Yes")
             Else
                 Print(1, NL + "X_Button" + Chr(9) + "= No")
             End If
 
-            If Y.Checked = t Then
+            If Y.Checked Then
                 Print(1, NL + "Y_Button" + Chr(9) + "= Yes")
             Else
                 Print(1, NL + "Y_Button" + Chr(9) + "= No")
@@ -610,16 +608,14 @@ Public Class Form1
     End Sub
 
     Private Sub ltrig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ltrig.Click
-        Dim t As Boolean = True
-
         ' The count is kept on Click, not CheckedChanged, because setting Checked from code does
         ' not raise Click. Unticking a box here therefore never feeds back into this handler or
         ' changes the count. The same pattern repeats for all ten button boxes.
-        If buttons = 4 And ltrig.Checked = t Then
+        If buttons = 4 And ltrig.Checked Then
             ltrig.Checked = False
         Else
 
-            If buttons < 4 And ltrig.Checked = t Then
+            If buttons < 4 And ltrig.Checked Then
                 buttons = buttons + 1
             End If
 
@@ -632,13 +628,11 @@ Public Class Form1
 
 
     Private Sub rtrig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtrig.Click
-        Dim t As Boolean = True
-
-        If buttons = 4 And rtrig.Checked = t Then
+        If buttons = 4 And rtrig.Checked Then
             rtrig.Checked = False
         Else
 
-            If buttons < 4 And rtrig.Checked = t Then
+            If buttons < 4 And rtrig.Checked Then
                 buttons = buttons + 1
             End If
 
@@ -651,13 +645,11 @@ Public Class Form1
 
 
     Private Sub back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles back.Click
-        Dim t As Boolean = True
-
-        If buttons = 4 And back.Checked = t Then
+        If buttons = 4 And back.Checked Then
             back.Checked = False
         Else
 
-            If buttons < 4 And back.Checked = t Then
+            If buttons < 4 And back.Checked Then
                 buttons = buttons + 1
             End If
 
@@ -668,13 +660,11 @@ Public Class Form1
     End Sub
 
     Private Sub start_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles start.Click
-        Dim t As Boolean = True
-
-        If buttons = 4 And start.Checked = t Then
+        If buttons = 4 And start.Checked Then
             start.Checked = False
         Else
 
-            If buttons < 4 And start.Checked = t Then
+            If buttons < 4 And start.Checked Then
                 buttons = buttons + 1
             End If
 
@@ -686,13 +676,11 @@ Public Class Form1
     End Sub
 
     Private Sub white_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles white.Click
-        Dim t As Boolean = True
-
-        If buttons = 4 And white.Checked = t Then
+        If buttons = 4 And white.Checked Then
             white.Checked = False
         Else
 
-            If buttons < 4 And white.Checked = t Then
+            If buttons < 4 And white.Checked Then
                 buttons = buttons + 1
             End If
 
@@ -703,13 +691,11 @@ Public Class Form1
     End Sub
 
     Private Sub black_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles black.Click
-        Dim t As Boolean = True
-
-        If buttons = 4 And black.Checked = t Then
+        If buttons = 4 And black.Checked Then
             black.Checked = False
         Else
 
-            If buttons < 4 And black.Checked = t Then
+            If buttons < 4 And black.Checked Then
                 buttons = buttons + 1
             End If
 
@@ -721,13 +707,11 @@ Public Class Form1
 
     Private Sub Y_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Y.Click
 
-        Dim t As Boolean = True
-
-        If buttons = 4 And Y.Checked = t Then
+        If buttons = 4 And Y.Checked Then
             Y.Checked = False
         Else
 
-            If buttons < 4 And Y.Checked = t Then
+            If buttons < 4 And Y.Checked Then
                 buttons = buttons + 1
             End If
 
@@ -739,13 +723,11 @@ Public Class Form1
 
     Private Sub B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B.Click
 
-        Dim t As Boolean = True
-
-        If buttons = 4 And B.Checked = t Then
+        If buttons = 4 And B.Checked Then
             B.Checked = False
         Else
 
-            If buttons < 4 And B.Checked = t Then
+            If buttons < 4 And B.Checked Then
                 buttons = buttons + 1
             End If
 
@@ -757,13 +739,11 @@ Public Class Form1
 
     Private Sub X_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X.Click
 
-        Dim t As Boolean = True
-
-        If buttons = 4 And X.Checked = t Then
+        If buttons = 4 And X.Checked Then
             X.Checked = False
         Else
 
-            If buttons < 4 And X.Checked = t Then
+            If buttons < 4 And X.Checked Then
                 buttons = buttons + 1
             End If
 
@@ -775,13 +755,11 @@ Public Class Form1
 
     Private Sub A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A.Click
 
-        Dim t As Boolean = True
-
-        If buttons = 4 And A.Checked = t Then
+        If buttons = 4 And A.Checked Then
             A.Checked = False
         Else
 
-            If buttons < 4 And A.Checked = t Then
+            If buttons < 4 And A.Checked Then
                 buttons = buttons + 1
             End If
 

@@ -5,11 +5,9 @@ Module Module1
     ''' "Root\A\B" gives 2. A node must be selected.
     ''' </summary>
     Function chk_place_in_tree(ByVal tree As TreeView)
-        Dim c, d As Integer
+        Dim d As Integer
         Dim n As Integer = 0
-        d = 1
-        c = Len(tree.SelectedNode.FullPath)
-        For d = 1 To c
+        For d = 1 To Len(tree.SelectedNode.FullPath)
             If Mid(tree.SelectedNode.FullPath, d, 1) = tree.PathSeparator Then
                 n = n + 1
             End If
@@ -27,10 +25,8 @@ Module Module1
     End Function
 
     Function Write_line(ByVal txt As String)
-        Dim nr As Integer = 1
-
         ' File number 1 must already be open.
-        PrintLine(nr, txt)
+        PrintLine(1, txt)
     End Function
 
 End Module
