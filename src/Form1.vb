@@ -176,7 +176,7 @@ Public Class Form1
             ComboBox11.Text = "Yes"
         Else
 
-            Dim NL As String = Chr(13) + Chr(10) ' New Line
+            Dim NL As String = vbCrLf ' New Line
             ' The path is relative, so the file lands in the current working directory. Output
             ' mode creates the file or replaces an existing one.
             FileOpen(1, "evox.ini", OpenMode.Output)
